@@ -27,7 +27,8 @@ Public Class FAQPageTests
             Next
         Next
         If webConfig IsNot Nothing Then File.WriteAllText(Path.Combine(site, "web.config"), webConfig)
-        File.Copy(GetType(PageHost).Assembly.Location, Path.Combine(site, "bin", Path.GetFileName(GetType(PageHost).Assembly.Location)))
+        Dim tests = GetType(PageHost).Assembly.Location
+        File.Copy(tests, Path.Combine(site, "bin", Path.GetFileName(tests)))
         Dim host = CType(ApplicationHost.CreateApplicationHost(GetType(PageHost), "/", site), PageHost)
         Dim html = host.Fetch("FAQ.aspx")
         Directory.Delete(site, True)
